@@ -22,7 +22,76 @@ Public Class Programacion
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        ' Other forms reach this one through Fprog, and the selectors fire before Load.
+        Fprog = Me
+        ' Mono binds no relation path, so the grids and selectors show plain views of their
+        ' tables, each filtered by Filtrar on the keys chosen above it.
+        ' The window's first BindingContext binds every control: dgprogramacion is out of the
+        ' window then, because its designer path fails over an empty contract table.
+        VCpto = New DataView(dsContratos1.CPTOSCONTRATADOS)
+        VProg = New DataView(dsContratos1.VOLUMENESPROG)
+        Controls.Remove(dgprogramacion)
+        dgconceptos.SetDataBinding(VCpto, "")
+        dgprogramacion.SetDataBinding(VProg, "")
+        Controls.Add(dgprogramacion)
+        VCap = Enlazar(cmbcapitulo, dsContratos1.CAPITULOS, "NIDCAPITULO")
+        VSub = Enlazar(cmbsubcap, dsContratos1.SUBCAPITULOS, "NIDSUBCAPITULO")
+        VPart = Enlazar(cmbpartida, dsContratos1.PARTIDASUNIV, "NIDPARTIDA")
+        AddHandler VCpto.ListChanged, AddressOf Filtrar
+        Filtrar(Me, EventArgs.Empty)
+    End Sub
 
+    Private VCap, VSub, VPart, VCpto, VProg As DataView
+    Private Filtrando As Boolean
+
+    Private Function Enlazar(ByVal cmb As ComboBox, ByVal tabla As DataTable, ByVal llave As String) As DataView
+        Dim vista As New DataView(tabla)
+        cmb.DataSource = Nothing
+        cmb.DisplayMember = "DESCRIPCION"
+        cmb.ValueMember = llave
+        cmb.DataSource = vista
+        AddHandler vista.ListChanged, AddressOf Filtrar
+        Return vista
+    End Function
+
+    ''' <summary>
+    ''' Narrows each level to the row chosen above it: chapter, subchapter, partida, then the
+    ''' concept current in dgconceptos. A selector keeps its chosen row (its Tag) across list
+    ''' resets, and falls back to its first row.
+    ''' </summary>
+    Private Sub Filtrar(ByVal sender As Object, ByVal e As EventArgs) Handles cmbcapitulo.SelectedIndexChanged, cmbsubcap.SelectedIndexChanged, cmbpartida.SelectedIndexChanged, dgconceptos.CurrentCellChanged
+        If Filtrando Or VPart Is Nothing Then Exit Sub
+        Filtrando = True
+        Try
+            Seguir(cmbcapitulo)
+            Filtro(VSub, "CAPI_NIDCAPITULO = " & Val(cmbcapitulo.SelectedValue))
+            Seguir(cmbsubcap)
+            Filtro(VPart, "SUB_NIDCAPITULO = " & Val(cmbcapitulo.SelectedValue) & " AND SUB_NIDSUBCAPITULO = " & Val(cmbsubcap.SelectedValue))
+            Seguir(cmbpartida)
+            Dim partida As String = "'" & Replace(CStr(cmbpartida.SelectedValue), "'", "''") & "'"
+            Filtro(VCpto, "PART_NIDPARTIDA = " & partida)
+            Dim fila As Integer = dgconceptos.CurrentRowIndex
+            Dim concepto As Object = 0
+            If fila >= 0 And fila < VCpto.Count Then concepto = VCpto(fila)("NIDCONCEPTO")
+            Filtro(VProg, "CPTO_NIDPARTIDA = " & partida & " AND CPTO_NIDCONCEPTO = " & concepto)
+        Finally
+            Filtrando = False
+        End Try
+    End Sub
+
+    Private Sub Seguir(ByVal cmb As ComboBox)
+        If cmb.SelectedIndex < 0 And cmb.Items.Count > 0 Then
+            If Not cmb.Tag Is Nothing Then cmb.SelectedValue = cmb.Tag
+            If cmb.SelectedIndex < 0 Then cmb.SelectedIndex = 0
+        ElseIf cmb.SelectedIndex >= 0 AndAlso cmb.Text <> cmb.GetItemText(cmb.SelectedItem) Then
+            ' A renamed row: the edit text is set again from the list.
+            cmb.Text = cmb.GetItemText(cmb.SelectedItem)
+        End If
+        cmb.Tag = cmb.SelectedValue
+    End Sub
+
+    Private Sub Filtro(ByVal vista As DataView, ByVal condicion As String)
+        If vista.RowFilter <> condicion Then vista.RowFilter = condicion
     End Sub
 
     Private Sub Programacion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -726,6 +795,7 @@ Public Class Programacion
 
     Private Sub cmbpartida_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbpartida.SelectedIndexChanged
         ' The partida total is recalculated every time the selected partida changes.
+        If VPart Is Nothing Then Exit Sub
         Fprog.txtpartidatot.Text = Format(CalculoPartida(Fprog.cmbpartida.SelectedValue), "$#,###,###,##0.00")
     End Sub
 

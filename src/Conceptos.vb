@@ -69,7 +69,7 @@ Public Class Conceptos
                                     ' Each next week starts the day after the previous one ends,
                                     ' so seven-day blocks run day 1–7, then 8–14.
                                     feciniprog = fecfinprog.AddDays(1)
-                                    fecfinprog = fecfinprog.AddDays(6)
+                                    fecfinprog = fecfinprog.AddDays(7)
                                 Next
                             Else
                                 ' The new concept id is the last row's NIDCONCEPTO plus one (last
@@ -81,8 +81,8 @@ Public Class Conceptos
                                 Dim i As Integer
                                 For i = 1 To Val(Fprog.cantidad.Text)
                                     Fprog.dsContratos1.VOLUMENESPROG.AddVOLUMENESPROGRow(i, feciniprog, fecfinprog, Count, Fprog.cmbpartida.SelectedValue, Fprog.cmbsubcap.SelectedValue, Fprog.cmbcapitulo.SelectedValue, Fprog.contrato.Text, 0)
-                                    feciniprog = fecfinprog
-                                    fecfinprog = fecfinprog.AddDays(6)
+                                    feciniprog = fecfinprog.AddDays(1)
+                                    fecfinprog = fecfinprog.AddDays(7)
                                 Next
                             End If
                         End If

@@ -83,10 +83,11 @@ Public Class Programacion
         If cmb.SelectedIndex < 0 And cmb.Items.Count > 0 Then
             If Not cmb.Tag Is Nothing Then cmb.SelectedValue = cmb.Tag
             If cmb.SelectedIndex < 0 Then cmb.SelectedIndex = 0
-        ElseIf cmb.SelectedIndex >= 0 AndAlso cmb.Text <> cmb.GetItemText(cmb.SelectedItem) Then
-            ' A renamed row: the edit text is set again from the list.
-            cmb.Text = cmb.GetItemText(cmb.SelectedItem)
         End If
+        ' The edit text follows the chosen row, also when it was renamed or none is left.
+        Dim texto As String = ""
+        If cmb.SelectedIndex >= 0 Then texto = cmb.GetItemText(cmb.SelectedItem)
+        If cmb.Text <> texto Then cmb.Text = texto
         cmb.Tag = cmb.SelectedValue
     End Sub
 

@@ -292,6 +292,8 @@ Public Class Programacion
                         End If
                     Next
                     dsContratos1.Tables("CAPITULOS").Rows.RemoveAt(Posi)
+                    ' The rows under it are only marked deleted until the change is committed.
+                    dsContratos1.AcceptChanges()
 
                 Else
                     Exit Sub
@@ -377,6 +379,8 @@ Public Class Programacion
                         End If
                     Next
                     dsContratos1.Tables("SUBCAPITULOS").Rows.RemoveAt(Posi)
+                    ' The rows under it are only marked deleted until the change is committed.
+                    dsContratos1.AcceptChanges()
                 Else
                     Exit Sub
                 End If
@@ -461,6 +465,8 @@ Public Class Programacion
                         End If
                     Next
                     dsContratos1.Tables("CPTOSCONTRATADOS").Rows.RemoveAt(Posi)
+                    ' The rows under it are only marked deleted until the change is committed.
+                    dsContratos1.AcceptChanges()
 
                 Else
                     Exit Sub
@@ -606,6 +612,8 @@ Public Class Programacion
                         End If
                     Next
                     dsContratos1.Tables("PARTIDASUNIV").Rows.RemoveAt(Posi)
+                    ' The rows under it are only marked deleted until the change is committed.
+                    dsContratos1.AcceptChanges()
 
                 Else
                     Exit Sub

@@ -27,15 +27,20 @@ Friend Module Ayuda
 
     ''' <summary>Answers the next modal windows, one action each, in order.</summary>
     Public Sub Responder(ByVal ParamArray acciones() As Action(Of Form))
-        Dim pendientes As New Queue(Of Action(Of Form))(acciones)
-        Dim hechas As New List(Of Form)
+        Responder(New Queue(Of Action(Of Form))(acciones), New List(Of Form))
+    End Sub
+
+    Private Sub Responder(ByVal pendientes As Queue(Of Action(Of Form)), ByVal hechas As List(Of Form))
         Dim reloj As New Timer With {.Interval = 50}
         AddHandler reloj.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
                                        If f.Modal AndAlso f.Visible AndAlso Not hechas.Contains(f) Then
+                                           reloj.Stop()
                                            hechas.Add(f)
-                                           If pendientes.Count = 1 Then reloj.Stop()
-                                           pendientes.Dequeue()(f)
+                                           Dim accion As Action(Of Form) = pendientes.Dequeue()
+                                           ' A window that this answer opens waits on a timer of its own.
+                                           If pendientes.Count > 0 Then Responder(pendientes, hechas)
+                                           accion(f)
                                            Exit For
                                        End If
                                    Next
@@ -43,17 +48,16 @@ Friend Module Ayuda
         reloj.Start()
     End Sub
 
-    ''' <summary>Presses a message box's button, and keeps its text.</summary>
+    ''' <summary>Presses a message box's button, and keeps the box's text in mensajes.</summary>
     Public Function Boton(ByVal texto As String, ByVal mensajes As List(Of String)) As Action(Of Form)
         Return Sub(f)
+                   mensajes.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                    For Each c As Control In f.Controls
-                       If TypeOf c Is Label OrElse c.GetType().Name = "Label" Then mensajes.Add(c.Text)
+                       If c.Text = texto Then
+                           CType(c, Button).PerformClick()
+                           Exit For
+                       End If
                    Next
-                   mensajes.Add(f.Text)
-                   For Each c As Control In f.Controls
-                       If TypeOf c Is Button AndAlso c.Text = texto Then CType(c, Button).PerformClick() : Exit Sub
-                   Next
-                   f.DialogResult = If(texto = "Cancel" Or texto = "No", DialogResult.Cancel, DialogResult.OK)
                End Sub
     End Function
 

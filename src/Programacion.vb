@@ -108,6 +108,11 @@ Public Class Programacion
         ParamReprog = 0
     End Sub
 
+    Private Sub Programacion_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        ' With several capture windows open, the dialogs work on the one in use.
+        Fprog = Me
+    End Sub
+
     Private Sub Estilo_Grid_Conceptos()
         Dim Columnas As New DataGridTextBoxColumn
         Dim I As Integer

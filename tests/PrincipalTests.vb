@@ -25,6 +25,14 @@ Public Class PrincipalTests
         Pump()
         Assert.Equal(2, p.MdiChildren.Length)
         Assert.All(p.MdiChildren, Sub(f) Assert.True(TypeOf f Is Programacion AndAlso f.Visible))
+        ' The last one closed, the first one goes on working with its own plan.
+        Dim primera As Programacion = CType(p.MdiChildren(0), Programacion)
+        CType(p.MdiChildren(1), Programacion).BtnSalir.PerformClick()
+        primera.Activate()
+        Pump()
+        Generar(primera)
+        NuevoCapitulo(primera, "CIMENTACION")
+        Assert.Equal("CIMENTACION", primera.cmbcapitulo.Text)
         p.Close()
     End Sub
 

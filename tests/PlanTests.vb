@@ -9,6 +9,16 @@ Public Class PlanTests
         Return String.Join(",", valores)
     End Function
 
+    ''' <summary>A new plan with one chapter, subchapter and partida, all chosen.</summary>
+    Private Function Partida() As Programacion
+        Dim f As Programacion = Ventana()
+        Generar(f)
+        NuevoCapitulo(f, "CIMENTACION")
+        NuevoSubcapitulo(f, "ZAPATAS")
+        NuevaPartida(f, "EXCAVACIONES")
+        Return f
+    End Function
+
     <Fact>
     Public Sub ChoosingASecondChapterNarrowsEveryLevel()
         Dim f As Programacion = Ventana()
@@ -140,11 +150,7 @@ Public Class PlanTests
 
     <Fact>
     Public Sub ConceptsAreAddedEditedAndRemovedWithTheirWeeks()
-        Dim f As Programacion = Ventana()
-        Generar(f)
-        NuevoCapitulo(f, "CIMENTACION")
-        NuevoSubcapitulo(f, "ZAPATAS")
-        NuevaPartida(f, "EXCAVACIONES")
+        Dim f As Programacion = Partida()
         Elegir(f.ctxmnuconceptos, f.dgconceptos, 0, Concepto("EXCAVACION" & vbCrLf & "A MANO", "", "80", "12.5"))
         Dim c As contratos.CPTOSCONTRATADOSRow = f.dsContratos1.CPTOSCONTRATADOS(0)
         Assert.Equal("EXCAVACION  A MANO|-|80|12.5|1000.00", String.Join("|", c.DESCRIPCION, c.UNIDAD, c.VOLUMEN, c.PUNITARIO, c.CANTIDAD))
@@ -169,11 +175,7 @@ Public Class PlanTests
 
     <Fact>
     Public Sub EveryConceptsWeeksAreConsecutiveSevenDayBlocks()
-        Dim f As Programacion = Ventana()
-        Generar(f)
-        NuevoCapitulo(f, "CIMENTACION")
-        NuevoSubcapitulo(f, "ZAPATAS")
-        NuevaPartida(f, "EXCAVACIONES")
+        Dim f As Programacion = Partida()
         NuevoConcepto(f, "EXCAVACION", "80", "12.5")
         NuevoConcepto(f, "RELLENO", "40", "10")
         For Each concepto As Decimal In {1D, 2D}
@@ -188,11 +190,7 @@ Public Class PlanTests
 
     <Fact>
     Public Sub AplicarSpreadsTheQuantityAndTotalProgramadoComparesIt()
-        Dim f As Programacion = Ventana()
-        Generar(f)
-        NuevoCapitulo(f, "CIMENTACION")
-        NuevoSubcapitulo(f, "ZAPATAS")
-        NuevaPartida(f, "EXCAVACIONES")
+        Dim f As Programacion = Partida()
         NuevoConcepto(f, "A", "100", "1")
         NuevoConcepto(f, "B", "40", "1")
         f.dgconceptos.CurrentRowIndex = 0

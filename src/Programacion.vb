@@ -68,6 +68,8 @@ Public Class Programacion
             Seguir(cmbsubcap)
             Filtro(VPart, "SUB_NIDCAPITULO = " & Val(cmbcapitulo.SelectedValue) & " AND SUB_NIDSUBCAPITULO = " & Val(cmbsubcap.SelectedValue))
             Seguir(cmbpartida)
+            ' Mono raises no SelectedIndexChanged when the list empties: the total follows here.
+            If cmbpartida.SelectedIndex < 0 Then cmbpartida_SelectedIndexChanged(cmbpartida, e)
             Dim partida As String = "'" & Replace(CStr(cmbpartida.SelectedValue), "'", "''") & "'"
             Filtro(VCpto, "PART_NIDPARTIDA = " & partida)
             Dim fila As Integer = dgconceptos.CurrentRowIndex

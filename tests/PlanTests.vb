@@ -34,6 +34,10 @@ Public Class PlanTests
         Assert.Equal("2", f.cmbpartida.SelectedValue)
         Assert.Equal("CONCEPTO ESTRUCTURA", Columna(f.dgconceptos, 0))
         Assert.Equal("1,2,3,4", Columna(f.dgprogramacion, 0))
+        NuevoCapitulo(f, "ACABADOS")
+        f.cmbcapitulo.SelectedIndex = 2
+        Pump()
+        Assert.Equal("$0.00", f.txtpartidatot.Text)
         f.cmbcapitulo.SelectedIndex = 0
         Pump()
         Assert.Equal("SUB CIMENTACION", f.cmbsubcap.Text)

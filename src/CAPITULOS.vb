@@ -37,7 +37,7 @@ Public Class CAPITULOS
 
     Private Sub CAPITULOS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Fprog.CambCap Then
-            descripcion.Text = Fprog.cmbcapitulo.SelectedText
+            descripcion.Text = Fprog.cmbcapitulo.Text
         End If
     End Sub
 End Class

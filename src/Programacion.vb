@@ -286,7 +286,7 @@ Public Class Programacion
         Dim A, Posi As Integer
         Try
             If IsNumeric(cmbcapitulo.SelectedValue) = True Then
-                mensaje = MsgBox("El siguiente Capitulo se Borrara: " & Chr(13) & "   " & cmbcapitulo.SelectedText, _
+                mensaje = MsgBox("El siguiente Capitulo se Borrara: " & Chr(13) & "   " & cmbcapitulo.Text, _
                MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Eliminacion de Capitulos")
 
                 ' The combo lists only the chapters under the current contract through the
@@ -374,7 +374,7 @@ Public Class Programacion
         Dim A, Posi As Integer
         Try
             If IsNumeric(cmbsubcap.SelectedValue) = True Then
-                mensaje = MsgBox("El siguiente SubCapitulo se Borrara: " & Chr(13) & "   " & cmbsubcap.SelectedText, _
+                mensaje = MsgBox("El siguiente SubCapitulo se Borrara: " & Chr(13) & "   " & cmbsubcap.Text, _
                  MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Eliminacion de SubCapitulo")
 
                 ' The row is located by key, as with chapters, because the combo index follows the
@@ -607,7 +607,7 @@ Public Class Programacion
         Dim A, Posi As Integer
         Try
             If IsNumeric(cmbpartida.SelectedValue) = True Then
-                mensaje = MsgBox("La siguiente Partida se Borrara: " & Chr(13) & "   " & cmbpartida.SelectedText, _
+                mensaje = MsgBox("La siguiente Partida se Borrara: " & Chr(13) & "   " & cmbpartida.Text, _
                   MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Eliminacion de Partida")
 
                 ' The row is located by key, as with chapters, because the combo index follows the

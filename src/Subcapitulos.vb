@@ -54,7 +54,7 @@ Public Class Subcapitulos
 
     Private Sub Subcapitulos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Fprog.CambSubCap Then
-            descripcion.Text = Fprog.cmbsubcap.SelectedText
+            descripcion.Text = Fprog.cmbsubcap.Text
         End If
 
     End Sub

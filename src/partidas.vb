@@ -91,7 +91,7 @@ Public Class partidas
 
     Private Sub partidas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Fprog.CambParti = True Then
-            partida.Text = Fprog.cmbpartida.SelectedText
+            partida.Text = Fprog.cmbpartida.Text
         End If
         Try
             Me.EstiloGrid()

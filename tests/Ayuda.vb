@@ -111,6 +111,14 @@ Friend Module Ayuda
                End Sub
     End Function
 
+    ''' <summary>Keeps the text the dialog opens with, then answers as Texto(valor).</summary>
+    Public Function Texto(ByVal valor As String, ByVal mostrados As List(Of String)) As Action(Of Form)
+        Return Sub(f)
+                   mostrados.Add(f.Controls("descripcion").Text)
+                   Texto(valor)(f)
+               End Sub
+    End Function
+
     Public Function Concepto(ByVal descripcion As String, ByVal unidad As String, ByVal volumen As String, ByVal pu As String) As Action(Of Form)
         Return Sub(f)
                    Dim d As Conceptos = CType(f, Conceptos)

@@ -68,7 +68,7 @@ Public Class partidas
         Else
             ' No is the default answer.
             If MessageBox.Show("¿Desea Asignar una Partida Existente de la Cuadricula?", "Seleccion de Partidas", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
-                If Not Fprog.dsContratos1.CPTOSCONTRATADOS Is Nothing Then
+                If Fprog.dsContratos1.PARTIDASUNIV.Count > 0 Then
                     ' Column 1 is DESCRIPCION, as set in EstiloGrid. The copy gets the next ID.
                     Fprog.dsContratos1.PARTIDASUNIV.AddPARTIDASUNIVRow(CStr(Val(Fprog.dsContratos1.Tables("PARTIDASUNIV").Rows(Fprog.dsContratos1.PARTIDASUNIV.Count - 1)("NIDPARTIDA")) + 1), dgpartidas.Item(dgpartidas.CurrentRowIndex, 1), Fprog.contrato.Text, Fprog.cmbcapitulo.SelectedValue, Fprog.cmbsubcap.SelectedValue)
                 End If

@@ -128,11 +128,14 @@ Public Class PlanTests
         Generar(f)
         NuevoCapitulo(f, "CIMENTACION")
         NuevoSubcapitulo(f, "ZAPATAS")
+        Dim mensajes As New List(Of String)
+        ' With no partida yet there is nothing in the grid to copy.
+        Elegir(f.ctxmnupartida, f.cmbpartida, 0, Texto(""), Boton("Yes", mensajes))
+        Assert.Equal(0, f.dsContratos1.PARTIDASUNIV.Count)
         NuevaPartida(f, "ACERO")
         NuevaPartida(f, "CONCRETO")
         Assert.Equal("1,2", Filas(f.dsContratos1.PARTIDASUNIV, "NIDPARTIDA"))
         Assert.Equal("1,1", Filas(f.dsContratos1.PARTIDASUNIV, "SUB_NIDSUBCAPITULO"))
-        Dim mensajes As New List(Of String)
         Dim copiar As Action(Of Form) = Sub(d)
                                             CType(d, partidas).dgpartidas.CurrentRowIndex = 1
                                             CType(d, partidas).Button1.PerformClick()

@@ -210,6 +210,12 @@ Public Class PlanTests
         NuevoConcepto(f, "B", "40", "1")
         f.dgconceptos.CurrentRowIndex = 0
         Pump()
+        ' Empty week fields, as after Generar: their error is shown and nothing changes.
+        Dim mensajes As New List(Of String)
+        Responder(Boton("OK", mensajes))
+        f.BtnAplica.PerformClick()
+        Assert.Single(mensajes)
+        Assert.Equal("0,0,0,0", Columna(f.dgprogramacion, 3))
         f.TxtSemi.Text = "1" : f.TxtSemf.Text = "4" : f.TxtSemC.Text = "100"
         f.BtnAplica.PerformClick()
         f.dgprogramacion.CurrentCell = New DataGridCell(1, 3)

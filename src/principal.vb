@@ -52,6 +52,8 @@ Public Class principal
         abrirxml.InitialDirectory = Application.StartupPath
         Try
             If abrirxml.ShowDialog = DialogResult.OK Then
+                ' The rows of an earlier export go first.
+                DSArchivo.Clear()
                 DSArchivo.ReadXml(abrirxml.FileName, XmlReadMode.ReadSchema)
 
                 nombreArchivoGenerado = abrirxml.FileName
@@ -65,81 +67,81 @@ Public Class principal
                 nombreArchivoGenerado = nombreArchivoGenerado + "txt"
                 ' False overwrites any existing file. ASCII encoding writes characters outside
                 ' ASCII, such as accented letters, as "?".
-                Dim archivoTxt As New StreamWriter(nombreArchivoGenerado, False, System.Text.Encoding.ASCII)
-                ' The nested loops join each level to its parent by key: chapter, then subchapter,
-                ' then general item, then contracted item, then scheduled volumes. A row whose
-                ' parent key matches nothing is never written.
-                For contador = 0 To DSArchivo.Tables("CAPITULOS").Rows.Count - 1
-                    DesCaptulo = DSArchivo.Tables("cAPITULOS").Rows(contador).Item("DESCRIPCION")
-                    NumCapitulo = DSArchivo.Tables("cAPITULOS").Rows(contador).Item("NIDCAPITULO")
-                    For contador2 = 0 To DSArchivo.Tables("SUBCAPITULOS").Rows.Count - 1
-                        If DSArchivo.Tables("CAPITULOS").Rows(contador).Item("NIDCAPITULO") = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("CAPI_NIDCAPITULO") Then 'si es el capitulo
-                            Descsubcapitulo = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("DESCRIPCION")
-                            NumSubcapitulo = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("NIDSUBCAPITULO")
-                            For contador3 = 0 To DSArchivo.Tables("PARTIDASUNIV").Rows.Count - 1 'verifica la partida
-                                If DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("NIDSUBCAPITULO") = DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("SUB_NIDSUBCAPITULO") Then
-                                    DescproUnivers = DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("DESCRIPCION")
-                                    NumCptoUniversal = DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("NIDPARTIDA")
-                                    For contadorCpto = 0 To DSArchivo.Tables("CPTOSCONTRATADOS").Rows.Count - 1
-                                        If DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("NIDPARTIDA") = DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("PART_NIDPARTIDA") Then 'VERIFICA LOS CONCEPTOS
-                                            DescCept = DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("DESCRIPCION")
-                                            ' Carriage returns and line feeds become spaces so
-                                            ' each item stays on a single output line.
-                                            DescCept = DescCept.Replace(Chr(13), " ")
-                                            DescCept2 = DescCept.Replace(Chr(10), " ")
+                Using archivoTxt As New StreamWriter(nombreArchivoGenerado, False, System.Text.Encoding.ASCII)
+                    ' The nested loops join each level to its parent by key: chapter, then subchapter,
+                    ' then general item, then contracted item, then scheduled volumes. A row whose
+                    ' parent key matches nothing is never written.
+                    For contador = 0 To DSArchivo.Tables("CAPITULOS").Rows.Count - 1
+                        DesCaptulo = DSArchivo.Tables("cAPITULOS").Rows(contador).Item("DESCRIPCION")
+                        NumCapitulo = DSArchivo.Tables("cAPITULOS").Rows(contador).Item("NIDCAPITULO")
+                        For contador2 = 0 To DSArchivo.Tables("SUBCAPITULOS").Rows.Count - 1
+                            If DSArchivo.Tables("CAPITULOS").Rows(contador).Item("NIDCAPITULO") = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("CAPI_NIDCAPITULO") Then 'si es el capitulo
+                                Descsubcapitulo = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("DESCRIPCION")
+                                NumSubcapitulo = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("NIDSUBCAPITULO")
+                                For contador3 = 0 To DSArchivo.Tables("PARTIDASUNIV").Rows.Count - 1 'verifica la partida
+                                    If DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("NIDSUBCAPITULO") = DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("SUB_NIDSUBCAPITULO") Then
+                                        DescproUnivers = DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("DESCRIPCION")
+                                        NumCptoUniversal = DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("NIDPARTIDA")
+                                        For contadorCpto = 0 To DSArchivo.Tables("CPTOSCONTRATADOS").Rows.Count - 1
+                                            If DSArchivo.Tables("PARTIDASUNIV").Rows(contador3).Item("NIDPARTIDA") = DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("PART_NIDPARTIDA") Then 'VERIFICA LOS CONCEPTOS
+                                                DescCept = DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("DESCRIPCION")
+                                                ' Carriage returns and line feeds become spaces so
+                                                ' each item stays on a single output line.
+                                                DescCept = DescCept.Replace(Chr(13), " ")
+                                                DescCept2 = DescCept.Replace(Chr(10), " ")
 
-                                            DescArmada = (DescCept2.Trim & Chr(9) & DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("UNIDAD"))
-                                            DescArmada = DescArmada & (Chr(9) & DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("VOLUMEN"))
-                                            DescArmada = DescArmada & Chr(9) & Format(DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("PUNITARIO"), "#########0.00")
-                                            ' A zero quantity leaves an empty field, but the tab
-                                            ' is still written so the later columns stay aligned.
-                                            If DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("CANTIDAD") <> 0 Then
-                                                DescArmada = DescArmada & Chr(9) & Format(DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("CANTIDAD"), "#########0.00")
-                                            Else
-                                                DescArmada = DescArmada & Chr(9)
+                                                DescArmada = (DescCept2.Trim & Chr(9) & DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("UNIDAD"))
+                                                DescArmada = DescArmada & (Chr(9) & DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("VOLUMEN"))
+                                                DescArmada = DescArmada & Chr(9) & Format(DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("PUNITARIO"), "#########0.00")
+                                                ' A zero quantity leaves an empty field, but the tab
+                                                ' is still written so the later columns stay aligned.
+                                                If DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("CANTIDAD") <> 0 Then
+                                                    DescArmada = DescArmada & Chr(9) & Format(DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("CANTIDAD"), "#########0.00")
+                                                Else
+                                                    DescArmada = DescArmada & Chr(9)
 
-                                            End If
-                                            For contadorvolu = 0 To DSArchivo.Tables("VOLUMENESPROG").Rows.Count - 1
-                                                If DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("NIDCONCEPTO") = DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("CPTO_NIDCONCEPTO") Then
-                                                    ' Each scheduled row adds one field ending in a tab,
-                                                    ' and a zero gives an empty field. Example: amounts
-                                                    ' 10, 0 and 5 give "10<tab><tab>5<tab>" and a total
-                                                    ' of 15.
-                                                    If DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO") <> 0 Then
-                                                        cadenay = cadenay & (DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO") & Chr(9))
-                                                    Else
-                                                        cadenay = cadenay + Chr(9)
-                                                    End If
-                                                    sumatoria = sumatoria + DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO")
                                                 End If
-                                            Next
-                                            ' When the total is zero the total column is left
-                                            ' empty. The line then ends with the last tab from the
-                                            ' scheduled amounts.
-                                            If sumatoria <> 0 Then
-                                                cadena = NumCapitulo & Chr(9) & DesCaptulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenay & sumatoria
-                                            Else
-                                                cadena = NumCapitulo & Chr(9) & DesCaptulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenay
+                                                For contadorvolu = 0 To DSArchivo.Tables("VOLUMENESPROG").Rows.Count - 1
+                                                    If DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("NIDCONCEPTO") = DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("CPTO_NIDCONCEPTO") Then
+                                                        ' Each scheduled row adds one field ending in a tab,
+                                                        ' and a zero gives an empty field. Example: amounts
+                                                        ' 10, 0 and 5 give "10<tab><tab>5<tab>" and a total
+                                                        ' of 15.
+                                                        If DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO") <> 0 Then
+                                                            cadenay = cadenay & (DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO") & Chr(9))
+                                                        Else
+                                                            cadenay = cadenay + Chr(9)
+                                                        End If
+                                                        sumatoria = sumatoria + DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO")
+                                                    End If
+                                                Next
+                                                ' When the total is zero the total column is left
+                                                ' empty. The line then ends with the last tab from the
+                                                ' scheduled amounts.
+                                                If sumatoria <> 0 Then
+                                                    cadena = NumCapitulo & Chr(9) & DesCaptulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenay & sumatoria
+                                                Else
+                                                    cadena = NumCapitulo & Chr(9) & DesCaptulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenay
+                                                End If
+
+                                                archivoTxt.WriteLine(cadena)
+                                                ' Reset per item so amounts and the total do not carry
+                                                ' into the next line.
+                                                cadenay = ""
+                                                sumatoria = 0
                                             End If
+                                        Next
+                                        DescArmada = ""
+                                    End If
+                                Next
+                                DescproUnivers = ""
+                            End If
+                        Next
+                        Descsubcapitulo = ""
 
-                                            archivoTxt.WriteLine(cadena)
-                                            ' Reset per item so amounts and the total do not carry
-                                            ' into the next line.
-                                            cadenay = ""
-                                            sumatoria = 0
-                                        End If
-                                    Next
-                                    DescArmada = ""
-                                End If
-                            Next
-                            DescproUnivers = ""
-                        End If
+
                     Next
-                    Descsubcapitulo = ""
-
-
-                Next
-                archivoTxt.Close()
+                End Using
                 MessageBox.Show("Proceso de Creación de Archivo de Texto Terminado", "Archivo de Texto", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             End If

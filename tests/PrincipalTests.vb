@@ -51,9 +51,12 @@ Public Class PrincipalTests
         Responder(Archivo(ruta))
         f.btnguardar.PerformClick()
         Dim mensajes As New List(Of String)
-        Responder(Archivo(ruta), Boton("OK", mensajes))
-        p.mnuGeneraTxt.PerformClick()
-        Assert.Equal("Proceso de Creación de Archivo de Texto Terminado", mensajes(0))
+        ' Twice in one session: the second export writes the same lines.
+        For vez As Integer = 1 To 2
+            Responder(Archivo(ruta), Boton("OK", mensajes))
+            p.mnuGeneraTxt.PerformClick()
+        Next
+        Assert.Equal({"Proceso de Creación de Archivo de Texto Terminado", "Proceso de Creación de Archivo de Texto Terminado"}, mensajes)
         Dim t As Char = Chr(9)
         Assert.Equal({
             String.Join(t, "1", "CIMENTACION", "1", "SUB CIMENTACION", "1", "PARTIDA CIMENTACION", "CONCEPTO CIMENTACION", "M3", "100", "1.00", "100.00", "10", "", "5", "", "15"),

@@ -712,6 +712,10 @@ Public Class Programacion
         txttotal.Text = Format(CalculoTot, "$#,###,###,##0.00")
         LblTitulo.Visible = False
         LblTitulo.Text = ""
+        ' A reprogramming left at its second click starts over.
+        ParamReprog = 0
+        BtnReprogramar.Text = "Reprogramacion"
+        PBarReprogra.Visible = False
         With fcargar
             .Filter = "Archivos Xml (*.xml)|*.xml|All Files (*.*)|*.*"
             .InitialDirectory = Application.StartupPath
@@ -789,6 +793,10 @@ Public Class Programacion
         txttotal.Text = Format(CalculoTot, "$#,###,###,##0.00")
         LblTitulo.Visible = False
         LblTitulo.Text = ""
+        ' A reprogramming left at its second click starts over.
+        ParamReprog = 0
+        BtnReprogramar.Text = "Reprogramacion"
+        PBarReprogra.Visible = False
     End Sub
 
     Private Sub BtnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSalir.Click

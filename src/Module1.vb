@@ -46,16 +46,14 @@ Module Module1
         Dim t As Integer
         For t = 0 To Fprog.dsContratos1.Tables("VOLUMENESPROG").Rows.Count - 1
             If Fprog.dsContratos1.Tables("VOLUMENESPROG").Rows(t).Item("CPTO_NIDPARTIDA") = part Then
-                Dim va As Boolean = Fprog.dsContratos1.Tables("VOLUMENESPROG").Rows(t).Item("CPTO_NIDCONCEPTO") = cpto
-                If va = True Then
+                If Fprog.dsContratos1.Tables("VOLUMENESPROG").Rows(t).Item("CPTO_NIDCONCEPTO") = cpto Then
                     TotCant += Fprog.dsContratos1.Tables("VOLUMENESPROG").Rows(t).Item("ACTUALPROGRAMADO")
                 End If
             End If
         Next
         ' Compared at two decimals, so 100.004 against 100.00 counts as equal, while 99.99 against
         ' 100.00 turns red.
-        Dim va2 As Boolean = Format(cant, "#,###,###,##0.00") <> Format(TotCant, "#,###,###,##0.00")
-        If va2 = True Then
+        If Format(cant, "#,###,###,##0.00") <> Format(TotCant, "#,###,###,##0.00") Then
             ' The box is read-only again after both branches.
             Fprog.TxtTotProg.ReadOnly = False
             Fprog.TxtTotProg.ForeColor = Color.Red

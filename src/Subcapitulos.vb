@@ -12,7 +12,6 @@ Public Class Subcapitulos
     Private Sub btnaceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaceptar.Click
 
         Dim fila As Integer
-        Dim encontrado As Boolean
         ' An empty description closes the dialog with no change.
         If descripcion.Text.Length > 0 Then
             '-----si es cambiar----
@@ -20,16 +19,14 @@ Public Class Subcapitulos
                 ' Every row whose id matches the selected subchapter is renamed, not just the
                 ' first.
                 For fila = 0 To Fprog.dsContratos1.Tables("SUBCAPITULOS").Rows.Count - 1
-                    encontrado = Fprog.dsContratos1.Tables("SUBCAPITULOS").Rows(fila).Item("NIDSUBCAPITULO") = Fprog.cmbsubcap.SelectedValue
-                    If encontrado Then
+                    If Fprog.dsContratos1.Tables("SUBCAPITULOS").Rows(fila).Item("NIDSUBCAPITULO") = Fprog.cmbsubcap.SelectedValue Then
                         Fprog.dsContratos1.Tables("SUBCAPITULOS").Rows(fila).Item("DESCRIPCION") = descripcion.Text
                     End If
                 Next
             Else
 
                 ' An empty table starts numbering at 1.
-                encontrado = Fprog.dsContratos1.Tables("SUBCAPITULOS").Rows.Count = 0
-                If encontrado Then
+                If Fprog.dsContratos1.Tables("SUBCAPITULOS").Rows.Count = 0 Then
                     Fprog.dsContratos1.SUBCAPITULOS.AddSUBCAPITULOSRow(1, descripcion.Text, Fprog.cmbcapitulo.SelectedValue, Fprog.contrato.Text)
                 Else
                     ' The new number is the last row's NIDSUBCAPITULO plus one, taken by position

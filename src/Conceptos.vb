@@ -75,12 +75,12 @@ Public Class Conceptos
                                 ' The new concept id is the last row's NIDCONCEPTO plus one (last
                                 ' 4 gives 5), so it relies on the final row holding the highest
                                 ' id. The weekly rows below use the same id.
-                                Dim Count As Integer = Val(Fprog.dsContratos1.Tables("CPTOSCONTRATADOS").Rows(Fprog.dsContratos1.CPTOSCONTRATADOS.Count - 1).Item("NIDCONCEPTO")) + 1
-                                Fprog.dsContratos1.CPTOSCONTRATADOS.AddCPTOSCONTRATADOSRow(Val(Fprog.dsContratos1.Tables("CPTOSCONTRATADOS").Rows(Fprog.dsContratos1.CPTOSCONTRATADOS.Count - 1).Item("NIDCONCEPTO")) + 1, 0, CDec(volumen.Text), CDec(pu.Text), Fprog.cmbpartida.SelectedValue, CDec(Fprog.cmbsubcap.SelectedValue), CDec(Fprog.cmbcapitulo.SelectedValue), Fprog.contrato.Text, concepto.Trim, unidad.Text, "", "", "", CDec(cantidad.Text))
+                                Dim IdConcepto As Integer = Val(Fprog.dsContratos1.Tables("CPTOSCONTRATADOS").Rows(Fprog.dsContratos1.CPTOSCONTRATADOS.Count - 1).Item("NIDCONCEPTO")) + 1
+                                Fprog.dsContratos1.CPTOSCONTRATADOS.AddCPTOSCONTRATADOSRow(IdConcepto, 0, CDec(volumen.Text), CDec(pu.Text), Fprog.cmbpartida.SelectedValue, CDec(Fprog.cmbsubcap.SelectedValue), CDec(Fprog.cmbcapitulo.SelectedValue), Fprog.contrato.Text, concepto.Trim, unidad.Text, "", "", "", CDec(cantidad.Text))
                                 Fprog.dsContratos1.CPTOSCONTRATADOS.AcceptChanges()
                                 Dim i As Integer
                                 For i = 1 To Val(Fprog.cantidad.Text)
-                                    Fprog.dsContratos1.VOLUMENESPROG.AddVOLUMENESPROGRow(i, feciniprog, fecfinprog, Count, Fprog.cmbpartida.SelectedValue, Fprog.cmbsubcap.SelectedValue, Fprog.cmbcapitulo.SelectedValue, Fprog.contrato.Text, 0)
+                                    Fprog.dsContratos1.VOLUMENESPROG.AddVOLUMENESPROGRow(i, feciniprog, fecfinprog, IdConcepto, Fprog.cmbpartida.SelectedValue, Fprog.cmbsubcap.SelectedValue, Fprog.cmbcapitulo.SelectedValue, Fprog.contrato.Text, 0)
                                     feciniprog = fecfinprog.AddDays(1)
                                     fecfinprog = fecfinprog.AddDays(7)
                                 Next

@@ -313,8 +313,8 @@ Public Class Programacion
     End Sub
 
     Private Sub CtxCapitulo_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctxmnucapitulos.Popup
-        Dim Mnu_AddFolder_Item As New MenuItem("&Nuevo Capitulo", AddressOf NuevoCapitulo)
-        Dim Mnu_Desc_Item As New MenuItem("&Editar Capitulo", AddressOf EditarCapitulo)
+        Dim Mnu_Nuevo_Item As New MenuItem("&Nuevo Capitulo", AddressOf NuevoCapitulo)
+        Dim Mnu_Editar_Item As New MenuItem("&Editar Capitulo", AddressOf EditarCapitulo)
         Dim Mnu_Borrar_Item As New MenuItem("&Borrar Capitulo", AddressOf BorrarCapitulo)
         Try
             ' The menu is rebuilt on each popup, and Clear stops items from piling up across
@@ -323,8 +323,8 @@ Public Class Programacion
             ' Items are added only when the menu opens over the chapter combo. Otherwise the menu
             ' stays empty.
             If ctxmnucapitulos.SourceControl Is cmbcapitulo Then
-                ctxmnucapitulos.MenuItems.Add(Mnu_AddFolder_Item)
-                ctxmnucapitulos.MenuItems.Add(Mnu_Desc_Item)
+                ctxmnucapitulos.MenuItems.Add(Mnu_Nuevo_Item)
+                ctxmnucapitulos.MenuItems.Add(Mnu_Editar_Item)
                 ctxmnucapitulos.MenuItems.Add(Mnu_Borrar_Item)
             End If
 
@@ -398,14 +398,14 @@ Public Class Programacion
     End Sub
 
     Private Sub ctxmnusubcapitulo_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctxmnusubcapitulo.Popup
-        Dim Mnu_AddFolder_Item As New MenuItem("&Nuevo SubCapitulo", AddressOf NuevoSubCapitulo)
-        Dim Mnu_Desc_Item As New MenuItem("&Editar SubCapitulo", AddressOf EditarSubCapitulo)
+        Dim Mnu_Nuevo_Item As New MenuItem("&Nuevo SubCapitulo", AddressOf NuevoSubCapitulo)
+        Dim Mnu_Editar_Item As New MenuItem("&Editar SubCapitulo", AddressOf EditarSubCapitulo)
         Dim Mnu_Borrar_Item As New MenuItem("&Borrar SubCapitulo", AddressOf BorrarSubCapitulo)
         Try
             ctxmnusubcapitulo.MenuItems.Clear()
             If ctxmnusubcapitulo.SourceControl Is cmbsubcap Then
-                ctxmnusubcapitulo.MenuItems.Add(Mnu_AddFolder_Item)
-                ctxmnusubcapitulo.MenuItems.Add(Mnu_Desc_Item)
+                ctxmnusubcapitulo.MenuItems.Add(Mnu_Nuevo_Item)
+                ctxmnusubcapitulo.MenuItems.Add(Mnu_Editar_Item)
                 ctxmnusubcapitulo.MenuItems.Add(Mnu_Borrar_Item)
             End If
         Catch ex As Exception
@@ -485,14 +485,14 @@ Public Class Programacion
     End Sub
 
     Private Sub ctxmnuconceptos_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctxmnuconceptos.Popup
-        Dim Mnu_AddFolder_Item As New MenuItem("&Nuevo Concepto", AddressOf NuevoConcepto)
-        Dim Mnu_Desc_Item As New MenuItem("&Editar Concepto", AddressOf EditarConcepto)
+        Dim Mnu_Nuevo_Item As New MenuItem("&Nuevo Concepto", AddressOf NuevoConcepto)
+        Dim Mnu_Editar_Item As New MenuItem("&Editar Concepto", AddressOf EditarConcepto)
         Dim Mnu_Borrar_Item As New MenuItem("&Borrar Concepto", AddressOf BorrarConcepto)
         Try
             ctxmnuconceptos.MenuItems.Clear()
             If ctxmnuconceptos.SourceControl Is dgconceptos Then
-                ctxmnuconceptos.MenuItems.Add(Mnu_AddFolder_Item)
-                ctxmnuconceptos.MenuItems.Add(Mnu_Desc_Item)
+                ctxmnuconceptos.MenuItems.Add(Mnu_Nuevo_Item)
+                ctxmnuconceptos.MenuItems.Add(Mnu_Editar_Item)
                 ctxmnuconceptos.MenuItems.Add(Mnu_Borrar_Item)
             End If
         Catch ex As Exception
@@ -632,14 +632,14 @@ Public Class Programacion
     End Sub
 
     Private Sub ctxmnupartida_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctxmnupartida.Popup
-        Dim Mnu_AddFolder_Item As New MenuItem("&Nueva Partida", AddressOf NuevoPartida)
-        Dim Mnu_Desc_Item As New MenuItem("&Editar Partida", AddressOf EditarPartida)
+        Dim Mnu_Nuevo_Item As New MenuItem("&Nueva Partida", AddressOf NuevoPartida)
+        Dim Mnu_Editar_Item As New MenuItem("&Editar Partida", AddressOf EditarPartida)
         Dim Mnu_Borrar_Item As New MenuItem("&Borrar Partida", AddressOf BorrarPartida)
         Try
             ctxmnupartida.MenuItems.Clear()
             If ctxmnupartida.SourceControl Is cmbpartida Then
-                ctxmnupartida.MenuItems.Add(Mnu_AddFolder_Item)
-                ctxmnupartida.MenuItems.Add(Mnu_Desc_Item)
+                ctxmnupartida.MenuItems.Add(Mnu_Nuevo_Item)
+                ctxmnupartida.MenuItems.Add(Mnu_Editar_Item)
                 ctxmnupartida.MenuItems.Add(Mnu_Borrar_Item)
 
             End If

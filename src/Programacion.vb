@@ -826,21 +826,20 @@ Public Class Programacion
 
     Private Sub BtnAplica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAplica.Click
         Dim TotSem As Double
-        Dim SemI, SemF, A As Double
+        Dim SemF, A As Double
         Dim VolSem As Double
         ' The quantity is split evenly over an inclusive range of weeks. For example, weeks 3 to 6
         ' with a quantity of 100 gives TotSem = 4 and 25 for each week. Empty or invalid week
         ' fields show their error instead.
         Try
             TotSem = CType(TxtSemf.Text, Double) - CType(TxtSemi.Text, Double) + 1
-            ' SemI holds the final week.
-            SemI = CType(TxtSemf.Text, Double)
+            SemF = CType(TxtSemf.Text, Double)
             VolSem = CType(TxtSemC.Text, Double)
             VolSem = VolSem / TotSem
 
             ' Grid row index = week number − 1. This assumes the programming grid lists the concept's
             ' weeks in order, starting at week 1.
-            For A = (CType(TxtSemi.Text, Double) - 1) To (SemI - 1)
+            For A = (CType(TxtSemi.Text, Double) - 1) To (SemF - 1)
 
                 ' Column 3 is ACTUALPROGRAMADO in the programming grid's style, the only editable
                 ' column. The value is written as text with four decimals.

@@ -117,7 +117,6 @@ Public Class Programacion
 
     Private Sub Estilo_Grid_Conceptos()
         Dim Columnas As New DataGridTextBoxColumn
-        Dim I As Integer
         Dim Formato As New DataGridTableStyle
 
         With Formato
@@ -186,7 +185,6 @@ Public Class Programacion
 
     Private Sub Estilo_Grid_Programacion()
         Dim Columnas As New DataGridTextBoxColumn
-        Dim I As Integer
         Dim Formato As New DataGridTableStyle
 
         With Formato

@@ -290,7 +290,7 @@ Public Class Programacion
                 ' The combo lists only the chapters under the current contract through the
                 ' relation path, so the row is found by its key rather than by the combo index. If
                 ' keys repeat, the last match is removed.
-                If mensaje = 1 Then
+                If mensaje = MsgBoxResult.Ok Then
                     For A = 0 To dsContratos1.Tables("CAPITULOS").Rows.Count - 1
                         If dsContratos1.Tables("CAPITULOS").Rows(A).Item("NIDCAPITULO") = cmbcapitulo.SelectedValue Then
                             Posi = A
@@ -377,7 +377,7 @@ Public Class Programacion
 
                 ' The row is located by key, as with chapters, because the combo index follows the
                 ' filtered relation view.
-                If mensaje = 1 Then
+                If mensaje = MsgBoxResult.Ok Then
                     For A = 0 To dsContratos1.Tables("SUBCAPITULOS").Rows.Count - 1
                         If dsContratos1.Tables("SUBCAPITULOS").Rows(A).Item("NIDSUBCAPITULO") = cmbsubcap.SelectedValue Then
                             Posi = A
@@ -456,8 +456,8 @@ Public Class Programacion
                 ' Column 0 of the conceptos grid is DESCRIPCION.
                 mensaje = MsgBox("El siguiente Concepto se Borrara: " & Chr(13) & "   " & Fprog.dgconceptos.Item(Fprog.dgconceptos.CurrentRowIndex, 0), _
                     MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Eliminacion de Concepto")
-                ' A MsgBox result of 1 is OK. Cancel leaves the data unchanged.
-                If mensaje = 1 Then
+                ' Cancel leaves the data unchanged.
+                If mensaje = MsgBoxResult.Ok Then
                     ' The grid shows only the concepts of the current partida, so its row index
                     ' does not match the table index. The row is found by partida and description
                     ' instead. If two concepts share a description, the last one is removed.
@@ -610,7 +610,7 @@ Public Class Programacion
 
                 ' The row is located by key, as with chapters, because the combo index follows the
                 ' filtered relation view.
-                If mensaje = 1 Then
+                If mensaje = MsgBoxResult.Ok Then
                     For A = 0 To dsContratos1.Tables("PARTIDASUNIV").Rows.Count - 1
                         If dsContratos1.Tables("PARTIDASUNIV").Rows(A).Item("NIDPARTIDA") = cmbpartida.SelectedValue Then
                             Posi = A

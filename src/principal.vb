@@ -72,8 +72,8 @@ Public Class principal
                     ' then general item, then contracted item, then scheduled volumes. A row whose
                     ' parent key matches nothing is never written.
                     For contador = 0 To DSArchivo.Tables("CAPITULOS").Rows.Count - 1
-                        DesCaptulo = DSArchivo.Tables("cAPITULOS").Rows(contador).Item("DESCRIPCION")
-                        NumCapitulo = DSArchivo.Tables("cAPITULOS").Rows(contador).Item("NIDCAPITULO")
+                        DesCaptulo = DSArchivo.Tables("CAPITULOS").Rows(contador).Item("DESCRIPCION")
+                        NumCapitulo = DSArchivo.Tables("CAPITULOS").Rows(contador).Item("NIDCAPITULO")
                         For contador2 = 0 To DSArchivo.Tables("SUBCAPITULOS").Rows.Count - 1
                             If DSArchivo.Tables("CAPITULOS").Rows(contador).Item("NIDCAPITULO") = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("CAPI_NIDCAPITULO") Then 'si es el capitulo
                                 Descsubcapitulo = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("DESCRIPCION")

@@ -35,7 +35,6 @@ Public Class principal
         Dim contador2 As Long
         Dim contador As Long
         Dim DescCept As String
-        Dim DescCept2 As String
         Dim DescArmada As String
         Dim DesCaptulo As String
         Dim Descsubcapitulo As String
@@ -88,9 +87,9 @@ Public Class principal
                                                 ' Carriage returns and line feeds become spaces so
                                                 ' each item stays on a single output line.
                                                 DescCept = DescCept.Replace(Chr(13), " ")
-                                                DescCept2 = DescCept.Replace(Chr(10), " ")
+                                                DescCept = DescCept.Replace(Chr(10), " ")
 
-                                                DescArmada = (DescCept2.Trim & Chr(9) & DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("UNIDAD"))
+                                                DescArmada = (DescCept.Trim & Chr(9) & DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("UNIDAD"))
                                                 DescArmada = DescArmada & (Chr(9) & DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("VOLUMEN"))
                                                 DescArmada = DescArmada & Chr(9) & Format(DSArchivo.Tables("CPTOSCONTRATADOS").Rows(contadorCpto).Item("PUNITARIO"), "#########0.00")
                                                 ' A zero quantity leaves an empty field, but the tab

@@ -36,17 +36,17 @@ Public Class principal
         Dim contador As Long
         Dim DescCept As String
         Dim DescArmada As String
-        Dim DesCaptulo As String
+        Dim DescCapitulo As String
         Dim Descsubcapitulo As String
         Dim DescproUnivers As String
         Dim contador3 As Long
         Dim contadorCpto As Long
         Dim contadorvolu As Long
-        Dim Longitudx As Integer
+        Dim Longitud As Integer
         Dim nombreArchivoGenerado As String
         Dim cadena As String
         Dim sumatoria As Double
-        Dim cadenay As String
+        Dim cadenaVolumenes As String
         abrirxml.Filter = "Archivos Xml (*.xml)|*.xml|All Files (*.*)|*.*"
         abrirxml.InitialDirectory = Application.StartupPath
         Try
@@ -58,11 +58,11 @@ Public Class principal
                 nombreArchivoGenerado = abrirxml.FileName
 
 
-                Longitudx = nombreArchivoGenerado.Length
+                Longitud = nombreArchivoGenerado.Length
                 ' Drops the last three characters, so the new extension only lines up with a
                 ' three-letter one. Example: "C:\obra\contrato.xml" becomes "C:\obra\contrato."
                 ' and then "C:\obra\contrato.txt".
-                nombreArchivoGenerado = Mid(nombreArchivoGenerado, 1, Longitudx - 3)
+                nombreArchivoGenerado = Mid(nombreArchivoGenerado, 1, Longitud - 3)
                 nombreArchivoGenerado = nombreArchivoGenerado + "txt"
                 ' False overwrites any existing file. ASCII encoding writes characters outside
                 ' ASCII, such as accented letters, as "?".
@@ -71,7 +71,7 @@ Public Class principal
                     ' then general item, then contracted item, then scheduled volumes. A row whose
                     ' parent key matches nothing is never written.
                     For contador = 0 To DSArchivo.Tables("CAPITULOS").Rows.Count - 1
-                        DesCaptulo = DSArchivo.Tables("CAPITULOS").Rows(contador).Item("DESCRIPCION")
+                        DescCapitulo = DSArchivo.Tables("CAPITULOS").Rows(contador).Item("DESCRIPCION")
                         NumCapitulo = DSArchivo.Tables("CAPITULOS").Rows(contador).Item("NIDCAPITULO")
                         For contador2 = 0 To DSArchivo.Tables("SUBCAPITULOS").Rows.Count - 1
                             If DSArchivo.Tables("CAPITULOS").Rows(contador).Item("NIDCAPITULO") = DSArchivo.Tables("SUBCAPITULOS").Rows(contador2).Item("CAPI_NIDCAPITULO") Then 'si es el capitulo
@@ -107,9 +107,9 @@ Public Class principal
                                                         ' 10, 0 and 5 give "10<tab><tab>5<tab>" and a total
                                                         ' of 15.
                                                         If DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO") <> 0 Then
-                                                            cadenay = cadenay & (DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO") & Chr(9))
+                                                            cadenaVolumenes = cadenaVolumenes & (DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO") & Chr(9))
                                                         Else
-                                                            cadenay = cadenay + Chr(9)
+                                                            cadenaVolumenes = cadenaVolumenes + Chr(9)
                                                         End If
                                                         sumatoria = sumatoria + DSArchivo.Tables("VOLUMENESPROG").Rows(contadorvolu).Item("ACTUALPROGRAMADO")
                                                     End If
@@ -118,15 +118,15 @@ Public Class principal
                                                 ' empty. The line then ends with the last tab from the
                                                 ' scheduled amounts.
                                                 If sumatoria <> 0 Then
-                                                    cadena = NumCapitulo & Chr(9) & DesCaptulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenay & sumatoria
+                                                    cadena = NumCapitulo & Chr(9) & DescCapitulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenaVolumenes & sumatoria
                                                 Else
-                                                    cadena = NumCapitulo & Chr(9) & DesCaptulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenay
+                                                    cadena = NumCapitulo & Chr(9) & DescCapitulo & Chr(9) & NumSubcapitulo & Chr(9) & Descsubcapitulo & Chr(9) & NumCptoUniversal & Chr(9) & DescproUnivers & Chr(9) & DescArmada & Chr(9) & cadenaVolumenes
                                                 End If
 
                                                 archivoTxt.WriteLine(cadena)
                                                 ' Reset per item so amounts and the total do not carry
                                                 ' into the next line.
-                                                cadenay = ""
+                                                cadenaVolumenes = ""
                                                 sumatoria = 0
                                             End If
                                         Next

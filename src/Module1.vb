@@ -7,7 +7,6 @@ Module Module1
     Public Fpartida As partidas
     Public ParamReprog As Integer
     Public Fech_Ant As Date
-    Public f_temp As Date
     Public semanas As Integer
 
 

@@ -872,7 +872,7 @@ Public Class Programacion
     ''' </summary>
     Private Sub BtnReprogramar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReprogramar.Click
         Dim Finicio, FFinal As Date
-        Dim Cantidad_semanas, L, A, s, I As Integer
+        Dim L, A, s, I As Integer
         Try
             If ParamReprog = 0 Then
                 cantidad.Enabled = True
@@ -934,7 +934,6 @@ Public Class Programacion
                             End If
                         Next
                     Next
-                    f_temp = Finicio
                     ' New weeks continue the calendar from where the re-dating loop stopped, and
                     ' each starts with a volume of 0. For example, going from 10 to 12 weeks adds
                     ' weeks 11 and 12 for every concept. When the count is unchanged, this loop

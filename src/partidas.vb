@@ -13,7 +13,6 @@ Public Class partidas
     End Sub
 
     Dim ColID As New DataGridTextBoxColumn
-    Dim Colorin As Integer
     Dim PubTableStyle As New DataGridTableStyle
     Private Sub EstiloGrid()
 
